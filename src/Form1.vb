@@ -1,0 +1,77 @@
+Imports System.Diagnostics
+
+Imports System.IO
+Imports System.Runtime.InteropServices
+Imports System.Reflection
+
+Public Class Form1
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Dim OD As New OpenFileDialog
+        OD.Title = "اختيار ملف  Dll "
+        OD.InitialDirectory = "C:\"
+        OD.Filter = "Dll files (*.dll*)|*.dll*"
+        OD.FilterIndex = 2
+        ' Puts the process's current directory back after the dialog closes.
+        OD.RestoreDirectory = True
+        Dim NameFile As String
+        If OD.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            NameFile = OD.FileName
+            DLLPath.Text = NameFile
+        End If
+    End Sub
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' Only an empty box is rejected; typed text goes to the tool as is.
+        If DLLPath.Text = "" Then
+            MsgBox("يرجي اختيار المكتبة اولا ", vbInformation, "خطأ")
+        Else
+            InstallService(DLLPath.Text)
+            MsgBox("تم التسجيل بنجاح ", vbInformation, "تم التسجيل")
+        End If
+    End Sub
+    Private Sub SurroundingSub()
+        Dim asm As [Assembly] = [Assembly].LoadFile("c:\temp\ImageConverter.dll")
+        Dim success As Boolean
+        Dim regService As New RegistrationServices()
+        success = regService.RegisterAssembly(asm, AssemblyRegistrationFlags.SetCodeBase)
+    End Sub
+    Public Sub InstallService(ByVal ServicePath As String)
+        ' The tool is taken from the runtime folder of the framework this process runs on, so its
+        ' version and bitness match the app's.
+        Dim RegPath As String = Path.Combine(RuntimeEnvironment.GetRuntimeDirectory(), "installutil.exe")
+        ' Quotes keep a path with spaces as one argument.
+        Dim getFileDetails As Process = Process.Start(RegPath, """" + ServicePath + """")
+        ' Each run is waited on, so the two never overlap and the caller's message shows only
+        ' after both exit.
+        getFileDetails.WaitForExit()
+        getFileDetails = Process.Start(RegPath, "/i" + " """ + ServicePath + """")
+        getFileDetails.WaitForExit()
+    End Sub
+    Public Sub UnInstallService(ByVal UnServicePath As String)
+        Dim RegPath As String = Path.Combine(RuntimeEnvironment.GetRuntimeDirectory(), "installutil.exe")
+        Dim getFileDetails As Process = Process.Start(RegPath, """" + UnServicePath + """")
+        getFileDetails.WaitForExit()
+        getFileDetails = Process.Start(RegPath, "/u" + " """ + UnServicePath + """")
+        getFileDetails.WaitForExit()
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        If DLLPath.Text = "" Then
+            MsgBox("يرجي اختيار المكتبة اولا ", vbInformation, "خطأ")
+        Else
+            UnInstallService(DLLPath.Text)
+            MsgBox("تمت الازالة بنجاح ", vbInformation, "نجاح العملية")
+        End If
+    End Sub
+
+    Private Sub GoToMyOfficna_Click(sender As Object, e As EventArgs) Handles GoToMyOfficna.Click
+        Dim Urle As String = "https://www.officena.net/ib/profile/000000-sample-author/"
+        ' On .NET Framework, Process.Start shell-executes a URL, opening the default browser.
+        System.Diagnostics.Process.Start(Urle)
+
+    End Sub
+
+    Private Sub WWWICSComToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WWWICSComToolStripMenuItem.Click
+        Dim Urle As String = "https://www.sample-site.example/"
+        System.Diagnostics.Process.Start(Urle)
+    End Sub
+End Class
