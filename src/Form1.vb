@@ -23,9 +23,10 @@ Public Class Form1
         ' Only an empty box is rejected; typed text goes to the tool as is.
         If DLLPath.Text = "" Then
             MsgBox("يرجي اختيار المكتبة اولا ", vbInformation, "خطأ")
-        Else
-            InstallService(DLLPath.Text)
+        ElseIf InstallService(DLLPath.Text) Then
             MsgBox("تم التسجيل بنجاح ", vbInformation, "تم التسجيل")
+        Else
+            MsgBox("فشل التسجيل ", vbInformation, "خطأ")
         End If
     End Sub
     Private Sub SurroundingSub()
@@ -34,7 +35,7 @@ Public Class Form1
         Dim regService As New RegistrationServices()
         success = regService.RegisterAssembly(asm, AssemblyRegistrationFlags.SetCodeBase)
     End Sub
-    Public Sub InstallService(ByVal ServicePath As String)
+    Public Function InstallService(ByVal ServicePath As String) As Boolean
         ' The tool is taken from the runtime folder of the framework this process runs on, so its
         ' version and bitness match the app's.
         Dim RegPath As String = Path.Combine(RuntimeEnvironment.GetRuntimeDirectory(), "installutil.exe")
@@ -43,23 +44,32 @@ Public Class Form1
         ' Each run is waited on, so the two never overlap and the caller's message shows only
         ' after both exit.
         getFileDetails.WaitForExit()
+        ' This run installs; its exit code tells the caller whether the library was registered.
+        InstallService = getFileDetails.ExitCode = 0
+        getFileDetails.Dispose()
         getFileDetails = Process.Start(RegPath, "/i" + " """ + ServicePath + """")
         getFileDetails.WaitForExit()
-    End Sub
-    Public Sub UnInstallService(ByVal UnServicePath As String)
+        getFileDetails.Dispose()
+    End Function
+    Public Function UnInstallService(ByVal UnServicePath As String) As Boolean
         Dim RegPath As String = Path.Combine(RuntimeEnvironment.GetRuntimeDirectory(), "installutil.exe")
         Dim getFileDetails As Process = Process.Start(RegPath, """" + UnServicePath + """")
         getFileDetails.WaitForExit()
+        getFileDetails.Dispose()
         getFileDetails = Process.Start(RegPath, "/u" + " """ + UnServicePath + """")
         getFileDetails.WaitForExit()
-    End Sub
+        ' This run uninstalls; its exit code tells the caller whether the registration was removed.
+        UnInstallService = getFileDetails.ExitCode = 0
+        getFileDetails.Dispose()
+    End Function
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         If DLLPath.Text = "" Then
             MsgBox("يرجي اختيار المكتبة اولا ", vbInformation, "خطأ")
-        Else
-            UnInstallService(DLLPath.Text)
+        ElseIf UnInstallService(DLLPath.Text) Then
             MsgBox("تمت الازالة بنجاح ", vbInformation, "نجاح العملية")
+        Else
+            MsgBox("فشلت الازالة ", vbInformation, "خطأ")
         End If
     End Sub
 

@@ -90,6 +90,8 @@ Public Class JobTests
     Public Sub RegisterRunsInstallutilOnTheDll()
         Assert.Equal(Tuple.Create("تم التسجيل", True), RunOn("RegKeyDll.Tests.dll", Function(f) f.Button2, "install.mark"))
         Assert.Equal(Tuple.Create("خطأ", False), RunOn("", Function(f) f.Button2, "install.mark"))
+        ' Mono's tool takes a full path for a switch and installs nothing: the message has to say so.
+        Assert.Equal(Tuple.Create("خطأ", False), RunOn(Path.Combine(Folder, "RegKeyDll.Tests.dll"), Function(f) f.Button2, "install.mark"))
     End Sub
 
     <Fact>
