@@ -40,27 +40,27 @@ Public Class Form1
         ' version and bitness match the app's.
         Dim RegPath As String = Path.Combine(RuntimeEnvironment.GetRuntimeDirectory(), "installutil.exe")
         ' Quotes keep a path with spaces as one argument.
-        Dim getFileDetails As Process = Process.Start(RegPath, """" + ServicePath + """")
+        Dim installUtil As Process = Process.Start(RegPath, """" + ServicePath + """")
         ' Each run is waited on, so the two never overlap and the caller's message shows only
         ' after both exit.
-        getFileDetails.WaitForExit()
+        installUtil.WaitForExit()
         ' This run installs; its exit code tells the caller whether the library was registered.
-        InstallService = getFileDetails.ExitCode = 0
-        getFileDetails.Dispose()
-        getFileDetails = Process.Start(RegPath, "/i" + " """ + ServicePath + """")
-        getFileDetails.WaitForExit()
-        getFileDetails.Dispose()
+        InstallService = installUtil.ExitCode = 0
+        installUtil.Dispose()
+        installUtil = Process.Start(RegPath, "/i" + " """ + ServicePath + """")
+        installUtil.WaitForExit()
+        installUtil.Dispose()
     End Function
-    Public Function UnInstallService(ByVal UnServicePath As String) As Boolean
+    Public Function UnInstallService(ByVal ServicePath As String) As Boolean
         Dim RegPath As String = Path.Combine(RuntimeEnvironment.GetRuntimeDirectory(), "installutil.exe")
-        Dim getFileDetails As Process = Process.Start(RegPath, """" + UnServicePath + """")
-        getFileDetails.WaitForExit()
-        getFileDetails.Dispose()
-        getFileDetails = Process.Start(RegPath, "/u" + " """ + UnServicePath + """")
-        getFileDetails.WaitForExit()
+        Dim installUtil As Process = Process.Start(RegPath, """" + ServicePath + """")
+        installUtil.WaitForExit()
+        installUtil.Dispose()
+        installUtil = Process.Start(RegPath, "/u" + " """ + ServicePath + """")
+        installUtil.WaitForExit()
         ' This run uninstalls; its exit code tells the caller whether the registration was removed.
-        UnInstallService = getFileDetails.ExitCode = 0
-        getFileDetails.Dispose()
+        UnInstallService = installUtil.ExitCode = 0
+        installUtil.Dispose()
     End Function
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
