@@ -29,7 +29,7 @@ Public Class Form1
             MsgBox("فشل التسجيل ", vbInformation, "خطأ")
         End If
     End Sub
-    Private Sub SurroundingSub()
+    Private Sub RegisterAssemblyForCom()
         Dim asm As [Assembly] = [Assembly].LoadFile("c:\temp\ImageConverter.dll")
         Dim success As Boolean
         Dim regService As New RegistrationServices()
