@@ -13,10 +13,8 @@ Public Class Form1
         OD.FilterIndex = 2
         ' Puts the process's current directory back after the dialog closes.
         OD.RestoreDirectory = True
-        Dim NameFile As String
         If OD.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            NameFile = OD.FileName
-            DLLPath.Text = NameFile
+            DLLPath.Text = OD.FileName
         End If
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
@@ -47,7 +45,7 @@ Public Class Form1
         ' This run installs; its exit code tells the caller whether the library was registered.
         InstallService = installUtil.ExitCode = 0
         installUtil.Dispose()
-        installUtil = Process.Start(RegPath, "/i" + " """ + ServicePath + """")
+        installUtil = Process.Start(RegPath, "/i """ + ServicePath + """")
         installUtil.WaitForExit()
         installUtil.Dispose()
     End Function
@@ -56,7 +54,7 @@ Public Class Form1
         Dim installUtil As Process = Process.Start(RegPath, """" + ServicePath + """")
         installUtil.WaitForExit()
         installUtil.Dispose()
-        installUtil = Process.Start(RegPath, "/u" + " """ + ServicePath + """")
+        installUtil = Process.Start(RegPath, "/u """ + ServicePath + """")
         installUtil.WaitForExit()
         ' This run uninstalls; its exit code tells the caller whether the registration was removed.
         UnInstallService = installUtil.ExitCode = 0
@@ -74,14 +72,12 @@ Public Class Form1
     End Sub
 
     Private Sub GoToMyOfficna_Click(sender As Object, e As EventArgs) Handles GoToMyOfficna.Click
-        Dim Urle As String = "https://www.officena.net/ib/profile/000000-sample-author/"
         ' On .NET Framework, Process.Start shell-executes a URL, opening the default browser.
-        System.Diagnostics.Process.Start(Urle)
+        Process.Start("https://www.officena.net/ib/profile/000000-sample-author/")
 
     End Sub
 
     Private Sub WWWICSComToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WWWICSComToolStripMenuItem.Click
-        Dim Urle As String = "https://www.sample-site.example/"
-        System.Diagnostics.Process.Start(Urle)
+        Process.Start("https://www.sample-site.example/")
     End Sub
 End Class
